@@ -22,7 +22,7 @@ Public Class Form1
         Next
     End Sub
 
-    Friend Sub Tile_MouseClick(ByVal sender As System.Object, ByVal e As MouseEventArgs)
+    Private Sub Tile_MouseClick(ByVal sender As System.Object, ByVal e As MouseEventArgs)
         Dim code As String = sender.Name
         If e.Button = MouseButtons.Right OrElse String.IsNullOrEmpty(My.Settings(code & "path")) Then
             ShowSettings(code)
@@ -35,7 +35,7 @@ Public Class Form1
     ''' Opens the dialog for one tile with its current icon and app. Its Save then updates the tile
     ''' on this window, the default instance of Form1.
     ''' </summary>
-    Friend Sub ShowSettings(ByVal code As String)
+    Private Sub ShowSettings(ByVal code As String)
         settings.Label1.Text = code
         settings.TextBox1.Text = My.Settings(code & "icon")
         settings.TextBox2.Text = My.Settings(code & "path")
