@@ -364,7 +364,7 @@ Public Class settings
         ' On Cancel the box keeps its current text. The FileName from the previous pick stays
         ' filled in, so browsing for the app starts with the icon's file name.
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            TextBox1.Text = (OpenFileDialog1.FileName.ToString)
+            TextBox1.Text = OpenFileDialog1.FileName
         End If
     End Sub
 
@@ -373,7 +373,7 @@ Public Class settings
         ' designer filter, these indexes must be changed to match.
         OpenFileDialog1.FilterIndex = 3
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            TextBox2.Text = (OpenFileDialog1.FileName.ToString)
+            TextBox2.Text = OpenFileDialog1.FileName
         End If
     End Sub
 
